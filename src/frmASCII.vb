@@ -13,9 +13,11 @@ Public Class frmASCII
 
         strBinary = ""
         strDigit = txtDigit.Text
-        ' Only a lowercase "x" prefix selects hex. An uppercase "X" goes to the character branch,
-        ' where Asc reads its first character.
-        If Strings.Left(strDigit, 1) = "x" And Len(strDigit) <> 1 Then
+        If Len(strDigit) = 0 Then Exit Sub
+        ' Only a lowercase "x" followed by hex digits selects hex. An uppercase "X", or an "x" with
+        ' any other character after it, goes to the character branch, where Asc reads its first
+        ' character.
+        If Strings.Left(strDigit, 1) = "x" And Len(strDigit) <> 1 And Not Mid(strDigit, 2) Like "*[!0-9A-Fa-f]*" Then
             strDigit = Strings.Right(strDigit.ToUpper, strDigit.Length - 1)
             ' The last hex digit is the low nibble and the first is the high nibble. For "x4F", 4
             ' * 16 + 15 = 79.
@@ -35,6 +37,8 @@ Public Class frmASCII
 
             strCharDigit = Chr(strDecDigit)
         ElseIf IsNumeric(strDigit) Then                              '=========================================
+            ' Chr takes no code outside 0 to 255, so such a number, as the label says, is not converted.
+            If CDbl(strDigit) < 0 Or CDbl(strDigit) > 255 Then Exit Sub
             strDecDigit = strDigit                                   'DECIMAL CONVERSION 
             intA = strDigit
             ' The high nibble is the quotient by 16 and the low nibble is the remainder. For 200,
@@ -57,7 +61,7 @@ Public Class frmASCII
         ' Codes 0 to 32 and 127 have no visible glyph, so their names are shown instead of the
         ' character. Space (32) is included.
         If CInt(Val(strDecDigit)) < 33 Or CInt(Val(strDecDigit)) = 127 Then
-            TextLessThan32(strDecDigit)
+            TextLessThan32(CInt(Val(strDecDigit)))
         Else
             txtChar.Text = strCharDigit
         End If
@@ -132,7 +136,6 @@ Public Class frmASCII
     Function TextLessThan32(ByVal strLetter0X As String) As String
 
         Select Case strLetter0X
-            ' The "00" to "09" forms match decimal entries typed with one leading zero.
             Case Is = "0", "00"
                 txtChar.Text = "NUL"
             Case Is = "1", "01"

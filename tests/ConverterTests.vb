@@ -28,6 +28,10 @@ Public Class ConverterTests
     <InlineData(" ", "20", "32", "SPC", "0010:0000")>
     <InlineData("x7F", "7F", "127", "DEL", "0111:1111")>
     <InlineData("x", "78", "120", "x", "0111:1000")>
+    <InlineData("x4G", "78", "120", "x4G", "0111:1000")>
+    <InlineData("010", "0A", "010", "LF", "0000:1010")>
+    <InlineData("", "", "", "", "")>
+    <InlineData("256", "", "", "", "")>
     Public Sub EnterConvertsTheEntry(entry As String, hex As String, dec As String, chr As String, binary As String)
         Field("txtDigit").Text = entry
         CType(Field("btnEnter"), Button).PerformClick()
