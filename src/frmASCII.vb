@@ -355,7 +355,14 @@ Public Class frmASCII
         Me.BackColor = Color.FromArgb(192, 192, 255)
 
         pen5.Dispose()
-        pen5.Dispose()
+        pen4.Dispose()
+        pen3.Dispose()
+        pen2.Dispose()
+        pen1.Dispose()
+        pen0.Dispose()
+        penA.Dispose()
+        gpTent.Dispose()
+        gpPath.Dispose()
     End Sub
 
     ''' <summary>
