@@ -263,14 +263,14 @@ Public Class frmASCII
     Private Sub frmASCII_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Const cWidth = 29 'Width
-        Const card = 20 'Height
+        Const cHeight = 20 'Height
         'Create a Bitmap Object from the imported image 
-        Dim tsImage As New Bitmap(picLogo.Image, cWidth, card)
+        Dim tsImage As New Bitmap(picLogo.Image, cWidth, cHeight)
 
 
         'Set the picLogo properties to appropriate value
         picLogo.Width = cWidth
-        picLogo.Height = card
+        picLogo.Height = cHeight
         picLogo.Image = tsImage
         'Position the image
         picLogo.Top = 10
