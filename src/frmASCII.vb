@@ -22,12 +22,12 @@ Public Class frmASCII
             ' The last hex digit is the low nibble and the first is the high nibble. For "x4F", 4
             ' * 16 + 15 = 79.
             strLetter01 = Strings.Right(strDigit.ToUpper, 1)
-            strBinaryReturn = ConvertFromHex(strLetter01)            '(item 0)
-            strLetter02 = Strings.Left(strDigit, 1)                  '(item 1)
+            strBinaryReturn = ConvertFromHex(strLetter01)
+            strLetter02 = Strings.Left(strDigit, 1)
             ' A single hex digit such as "xA" has no high nibble, so the high nibble is taken as
             ' "0".
             If strDigit.Length = 1 Then strLetter02 = "0"
-            strNumHold = (ConvertFromHex(strLetter02))               '(item 2)
+            strNumHold = (ConvertFromHex(strLetter02))
             intR = Val(strBinaryReturn)
             intA = Val(strNumHold)
 
