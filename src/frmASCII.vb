@@ -27,7 +27,7 @@ Public Class frmASCII
             ' A single hex digit such as "xA" has no high nibble, so the high nibble is taken as
             ' "0".
             If strDigit.Length = 1 Then strLetter02 = "0"
-            strNumHold = (ConvertFromHex(strLetter02))
+            strNumHold = ConvertFromHex(strLetter02)
             intR = Val(strBinaryReturn)
             intA = Val(strNumHold)
 
