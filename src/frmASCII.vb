@@ -285,7 +285,7 @@ Public Class frmASCII
     End Sub
 
     Private Sub frmASCII_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        Dim gpPath As New Drawing2D.GraphicsPath, gpTent As Drawing2D.GraphicsPath
+        Dim gpPath As Drawing2D.GraphicsPath
 
         Dim pen5 As New Pen(Color.Red, 2)
         Dim pen4 As New Pen(Color.Blue, 2)
@@ -339,8 +339,8 @@ Public Class frmASCII
 
         ' Four 90-degree corner arcs of 25 x 25 form a rounded rectangle. Anything outside it is
         ' neither painted nor clickable.
-        gpTent = New Drawing2D.GraphicsPath
-        With gpTent
+        gpPath = New Drawing2D.GraphicsPath
+        With gpPath
             .StartFigure()                                                                'Start from Top Left Corner
             .AddArc(0, 0, intWidth, intHeight, 180, 90)                                   ' Create Arc
             .AddArc(Me.Width - 27, 0, intWidth, intHeight, -90, 90)                       ' Create Arc
@@ -350,7 +350,7 @@ Public Class frmASCII
         End With
 
         'Set the form's Region to the Path to Clip Form
-        Me.Region = New Region(gpTent)
+        Me.Region = New Region(gpPath)
 
         Me.BackColor = Color.FromArgb(192, 192, 255)
 
@@ -361,7 +361,6 @@ Public Class frmASCII
         pen1.Dispose()
         pen0.Dispose()
         penA.Dispose()
-        gpTent.Dispose()
         gpPath.Dispose()
     End Sub
 
